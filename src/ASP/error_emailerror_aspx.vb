@@ -6,6 +6,7 @@ Namespace ASP
     <System.Runtime.CompilerServices.CompilerGlobalScope()>
     Public Class error_emailerror_aspx
         Inherits Global.error_emailerror
+        Implements System.Web.SessionState.IRequiresSessionState
 
         ''' <summary>
         ''' Shared by all instances. The string resource and the file dependency list are loaded
