@@ -16,4 +16,16 @@ Public Class EmailErrorPageTests
         Assert.Contains("<tr>" & vbCrLf & "        <td></td>" & vbCrLf & "      </tr>", html)
         Assert.Contains("</table>", html)
     End Sub
+
+    <Fact>
+    Public Sub EveryLocalFileThePageLinksToIsInTheSite()
+        Dim page As New Uri("http://127.0.0.1/error/emailerror.aspx")
+        Dim files As New List(Of String)
+        For Each link As Text.RegularExpressions.Match In Text.RegularExpressions.Regex.Matches(Site.Render(), "(?:href|src)=""([^""]+)""")
+            Dim target As New Uri(page, HttpUtility.HtmlDecode(link.Groups(1).Value))
+            If target.Host = page.Host AndAlso Not target.AbsolutePath.EndsWith(".axd") Then files.Add(target.AbsolutePath)
+        Next
+        Assert.Equal({"/App_Themes/stylesheet-8000.css", "/App_JScript/jquery-3.4.1.min.js", "/images/black-error-16.png"}, files)
+        Assert.All(files, Sub(linked) Assert.True(File.Exists(SiteHost.Folder & linked), linked))
+    End Sub
 End Class

@@ -5,10 +5,12 @@
 Public Class SiteHost
     Inherits MarshalByRefObject
 
+    ''' <summary>The built site: src/, which holds web.config and bin/.</summary>
+    Public Shared ReadOnly Folder As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src"))
+
     Public Shared Function Start() As SiteHost
-        Dim site As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src"))
-        File.Copy(GetType(SiteHost).Assembly.Location, Path.Combine(site, "bin", "Tests.dll"), True)
-        Return CType(ApplicationHost.CreateApplicationHost(GetType(SiteHost), "/", site), SiteHost)
+        File.Copy(GetType(SiteHost).Assembly.Location, Path.Combine(Folder, "bin", "Tests.dll"), True)
+        Return CType(ApplicationHost.CreateApplicationHost(GetType(SiteHost), "/", Folder), SiteHost)
     End Function
 
     ''' <summary>The page from the handler factory, with a session that holds this error code.</summary>
