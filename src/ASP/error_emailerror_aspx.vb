@@ -327,12 +327,10 @@ Namespace ASP
             Dim codeBlock As Telerik.Web.UI.RadCodeBlock
             Dim closingLiteral As System.Web.UI.LiteralControl
             Dim parser As System.Web.UI.IParserAccessor
-            ' Width and Height each get their own Unit. The percentage height fills the page only
-            ' because the inline style sets html, body and form to height 100%.
-            Dim size As New System.Web.UI.WebControls.Unit(100.0, System.Web.UI.WebControls.UnitType.Percentage)
-            panel.Width = size
-            size = New System.Web.UI.WebControls.Unit(100.0, System.Web.UI.WebControls.UnitType.Percentage)
-            panel.Height = size
+            panel.Width = New System.Web.UI.WebControls.Unit(100.0, System.Web.UI.WebControls.UnitType.Percentage)
+            ' The percentage height fills the page only because the inline style sets html, body
+            ' and form to height 100%.
+            panel.Height = New System.Web.UI.WebControls.Unit(100.0, System.Web.UI.WebControls.UnitType.Percentage)
             panel.CssClass = "mainPanel"
             ' Children are added in render order. The literals carry unbalanced tags, so
             ' reordering them breaks the markup nesting.
