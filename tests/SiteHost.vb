@@ -5,6 +5,9 @@
 Public Class SiteHost
     Inherits MarshalByRefObject
 
+    ''' <summary>The page's path in the site, as web.config maps it.</summary>
+    Private Const PagePath As String = "/error/emailerror.aspx"
+
     ''' <summary>The built site: src/, which holds web.config and bin/.</summary>
     Public Shared ReadOnly Folder As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src"))
 
@@ -21,7 +24,7 @@ Public Class SiteHost
         items("ErrorCode") = errorCode
         SessionStateUtility.AddHttpSessionStateToContext(context, New HttpSessionStateContainer("test", items, New HttpStaticObjectsCollection(), 20, True, HttpCookieMode.UseCookies, SessionStateMode.InProc, False))
         HttpContext.Current = context
-        Dim page As IHttpHandler = New __ASP.EmailErrorHandlerFactory().GetHandler(context, "GET", "/error/emailerror.aspx", Nothing)
+        Dim page As IHttpHandler = New __ASP.EmailErrorHandlerFactory().GetHandler(context, "GET", PagePath, Nothing)
         page.ProcessRequest(context)
         context.Response.Flush()
         Return output.ToString()
@@ -46,15 +49,15 @@ Public Class SiteHost
         Public ReadOnly Ended As New Threading.ManualResetEvent(False)
 
         Public Sub New(ByVal output As TextWriter)
-            MyBase.New("error/emailerror.aspx", "", output)
+            MyBase.New(PagePath.TrimStart("/"c), "", output)
         End Sub
 
         Public Overrides Function GetUriPath() As String
-            Return "/error/emailerror.aspx"
+            Return PagePath
         End Function
 
         Public Overrides Function GetFilePath() As String
-            Return "/error/emailerror.aspx"
+            Return PagePath
         End Function
 
         Public Overrides Sub EndOfRequest()
